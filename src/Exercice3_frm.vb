@@ -481,6 +481,19 @@ Public Class Exercice3_frm
         N10_cb.Text = ""
         N11_cb.Text = ""
         N12_cb.Text = ""
+        ' Clearing the text leaves the last answer selected, so the selection is cleared too.
+        N1_cb.SelectedIndex = -1
+        N2_cb.SelectedIndex = -1
+        N3_cb.SelectedIndex = -1
+        N4_cb.SelectedIndex = -1
+        N5_cb.SelectedIndex = -1
+        N6_cb.SelectedIndex = -1
+        N7_cb.SelectedIndex = -1
+        N8_cb.SelectedIndex = -1
+        N9_cb.SelectedIndex = -1
+        N10_cb.SelectedIndex = -1
+        N11_cb.SelectedIndex = -1
+        N12_cb.SelectedIndex = -1
     End Sub
 #End Region
 
