@@ -24,109 +24,109 @@ Public Class Documentation_frm
 #Region "Load Documentation's text in Text_rtb"
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        ' Relative path resolves against the process's current directory, not the exe folder, so
-        ' Doc must be reachable from wherever the app is started. One-argument LoadFile expects
+        ' Doc is looked up beside the exe, not in the process's current directory, so the app
+        ' finds it wherever it is started from. One-argument LoadFile expects
         ' rich text, so a plain file fails to load.
-        Text_rtb.LoadFile("Doc\int.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\int.rtf"))
     End Sub
 
     Private Sub Documentation_frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Same file as the Introduction item so the form opens on that article.
-        Text_rtb.LoadFile("Doc\int.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\int.rtf"))
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
         ' Each load replaces the whole content; ReadOnly stops typing but not LoadFile. Parent
         ' items such as MenuItem4 and MenuItem7 have no handler since they only open submenus.
-        Text_rtb.LoadFile("Doc\senmem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\senmem.rtf"))
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Text_rtb.LoadFile("Doc\stown.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\stown.rtf"))
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Text_rtb.LoadFile("Doc\epism.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\epism.rtf"))
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
-        Text_rtb.LoadFile("Doc\semm.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\semm.rtf"))
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Text_rtb.LoadFile("Doc\promem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\promem.rtf"))
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Text_rtb.LoadFile("Doc\ioltms.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\ioltms.rtf"))
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Text_rtb.LoadFile("Doc\eandr.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\eandr.rtf"))
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Text_rtb.LoadFile("Doc\expmem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\expmem.rtf"))
     End Sub
 
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
-        Text_rtb.LoadFile("Doc\impmem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\impmem.rtf"))
     End Sub
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
-        Text_rtb.LoadFile("Doc\retcues.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\retcues.rtf"))
     End Sub
 
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
-        Text_rtb.LoadFile("Doc\dvajv.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\dvajv.rtf"))
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        Text_rtb.LoadFile("Doc\flamem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\flamem.rtf"))
     End Sub
 
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
-        Text_rtb.LoadFile("Doc\totts.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\totts.rtf"))
     End Sub
 
     Private Sub MenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
-        Text_rtb.LoadFile("Doc\memrec.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\memrec.rtf"))
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Text_rtb.LoadFile("Doc\eyetest.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\eyetest.rtf"))
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Text_rtb.LoadFile("Doc\recmem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\recmem.rtf"))
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Text_rtb.LoadFile("Doc\ratof.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\ratof.rtf"))
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Text_rtb.LoadFile("Doc\dtof.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\dtof.rtf"))
     End Sub
 
     Private Sub MenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
-        Text_rtb.LoadFile("Doc\itof.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\itof.rtf"))
     End Sub
 
     Private Sub MenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
-        Text_rtb.LoadFile("Doc\rep.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\rep.rtf"))
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Text_rtb.LoadFile("Doc\bsiim.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\bsiim.rtf"))
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Text_rtb.LoadFile("Doc\bioomem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\bioomem.rtf"))
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Text_rtb.LoadFile("Doc\exmem.rtf")
+        Text_rtb.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Doc\exmem.rtf"))
     End Sub
 
 #End Region

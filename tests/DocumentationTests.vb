@@ -1,16 +1,25 @@
 Public Class DocumentationTests
 
+    ''' <summary>
+    ''' Started from another folder, as from a shortcut: the articles are still found beside the program.
+    ''' </summary>
     <Fact>
     Public Sub OpensOnIntroductionAndTopicsReplaceTheArticle()
-        Dim frm As New Documentation_frm
-        frm.Show()
-        Application.DoEvents()
-        Assert.StartsWith("Introduction" & vbLf, frm.Text_rtb.Text)
+        Dim Folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Dim frm As New Documentation_frm
+            frm.Show()
+            Application.DoEvents()
+            Assert.StartsWith("Introduction" & vbLf, frm.Text_rtb.Text)
 
-        frm.MenuItem19.PerformClick()
-        Assert.StartsWith(frm.MenuItem19.Text & vbLf, frm.Text_rtb.Text)
-        Assert.DoesNotContain("Introduction", frm.Text_rtb.Text)
-        frm.Close()
+            frm.MenuItem19.PerformClick()
+            Assert.StartsWith(frm.MenuItem19.Text & vbLf, frm.Text_rtb.Text)
+            Assert.DoesNotContain("Introduction", frm.Text_rtb.Text)
+            frm.Close()
+        Finally
+            Environment.CurrentDirectory = Folder
+        End Try
     End Sub
 
     <Fact>
