@@ -81,8 +81,6 @@ Public Class Exercice1_frm
     End Sub
 
     Private Sub Begin_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Begin_btn.Click
-        Dim Sound As Boolean = True
-
         N = 0
         N1 = 0
         N2 = 0
@@ -129,16 +127,13 @@ Public Class Exercice1_frm
             SelectDigits_gb.Enabled = True
             SelectPreset_gb.Enabled = True
             Call TextClear()
-            ' Comparisons chain left to right, so this reads (sec10_rb.Checked = Sound) = True.
-            ' Sound is always True, so the test is just sec10_rb.Checked. The same holds for every
-            ' "= Sound" test in this class.
-            If sec10_rb.Checked = Sound = True Then
+            If sec10_rb.Checked = True Then
                 timer_lbl.Text = "10"
-            ElseIf sec15_rb.Checked = Sound = True Then
+            ElseIf sec15_rb.Checked = True Then
                 timer_lbl.Text = "15"
-            ElseIf sec20_rb.Checked = Sound = True Then
+            ElseIf sec20_rb.Checked = True Then
                 timer_lbl.Text = "20"
-            ElseIf sec30_rb.Checked = Sound = True Then
+            ElseIf sec30_rb.Checked = True Then
                 timer_lbl.Text = "30"
             End If
             Call Nenable()
@@ -155,13 +150,13 @@ Public Class Exercice1_frm
             SelectPreset_gb.Enabled = False
             Call TextClear()
             Call Ndisable(12)
-            If sec10_rb.Checked = Sound = True Then
+            If sec10_rb.Checked = True Then
                 timer_lbl.Text = 10
-            ElseIf sec15_rb.Checked = Sound = True Then
+            ElseIf sec15_rb.Checked = True Then
                 timer_lbl.Text = 15
-            ElseIf sec20_rb.Checked = Sound = True Then
+            ElseIf sec20_rb.Checked = True Then
                 timer_lbl.Text = 20
-            ElseIf sec30_rb.Checked = Sound = True Then
+            ElseIf sec30_rb.Checked = True Then
                 timer_lbl.Text = 30
             End If
             Timer.Start()
@@ -204,18 +199,17 @@ Public Class Exercice1_frm
     End Sub
 
     Private Sub Random()
-        Dim Sound As Boolean = True
         Dim newrandom As New System.Random()
 
-        If digits3_rb.Checked = Sound Then
+        If digits3_rb.Checked = True Then
             ' Next excludes its upper bound, so this gives 100 to 998. The other widths follow the
             ' same rule.
             Number_lbl.Text = newrandom.Next(100, 999)
-        ElseIf digits2_rb.Checked = Sound Then
+        ElseIf digits2_rb.Checked = True Then
             Number_lbl.Text = newrandom.Next(10, 99)
-        ElseIf digits4_rb.Checked = Sound Then
+        ElseIf digits4_rb.Checked = True Then
             Number_lbl.Text = newrandom.Next(1000, 9999)
-        ElseIf digits5_rb.Checked = Sound Then
+        ElseIf digits5_rb.Checked = True Then
             Number_lbl.Text = newrandom.Next(10000, 99999)
         End If
 
@@ -257,9 +251,8 @@ Public Class Exercice1_frm
     End Sub
 
     Private Sub Validate_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validate_btn.Click
-        Dim Sound As Boolean = True
         Try
-            If case3_rb.Checked = Sound Then
+            If case3_rb.Checked = True Then
                 ' Comparing an Integer with a TextBox string converts the text to a number, so an
                 ' empty or non-numeric box throws and lands in the Catch. And does not
                 ' short-circuit, so every box in the set is converted even after a mismatch.
@@ -268,20 +261,20 @@ Public Class Exercice1_frm
                 Else
                     Call loss()
                 End If
-            ElseIf case6_rb.Checked = Sound Then
+            ElseIf case6_rb.Checked = True Then
                 If N1 = N1_tb.Text And N2 = N2_tb.Text And N3 = N3_tb.Text And N4 = N4_tb.Text And N5 = N5_tb.Text And N6 = N6_tb.Text Then
                     Call win()
                 Else
                     Call loss()
                 End If
 
-            ElseIf case9_rb.Checked = Sound Then
+            ElseIf case9_rb.Checked = True Then
                 If N1 = N1_tb.Text And N2 = N2_tb.Text And N3 = N3_tb.Text And N4 = N4_tb.Text And N5 = N5_tb.Text And N6 = N6_tb.Text And N7 = N7_tb.Text And N8 = N8_tb.Text And N9 = N9_tb.Text Then
                     Call win()
                 Else
                     Call loss()
                 End If
-            ElseIf case12_rb.Checked = Sound Then
+            ElseIf case12_rb.Checked = True Then
                 If N1 = N1_tb.Text And N2 = N2_tb.Text And N3 = N3_tb.Text And N4 = N4_tb.Text And N5 = N5_tb.Text And N6 = N6_tb.Text And N7 = N7_tb.Text And N8 = N8_tb.Text And N9 = N9_tb.Text And N10 = N10_tb.Text And N11 = N11_tb.Text And N12 = N12_tb.Text Then
                     Call win()
                 Else
@@ -327,7 +320,6 @@ Public Class Exercice1_frm
     End Sub
 
     Private Sub Reset_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset_btn.Click
-        Dim Sound As Boolean = True
         Begin_btn.Enabled = True
         Me.AcceptButton = Begin_btn
         Timer.Stop()
@@ -340,13 +332,13 @@ Public Class Exercice1_frm
         End If
         Call Nenable()
         ' Restoring a nonzero count also disables Validate through timer_lbl_TextChanged.
-        If sec10_rb.Checked = Sound = True Then
+        If sec10_rb.Checked = True Then
             timer_lbl.Text = "10"
-        ElseIf sec15_rb.Checked = Sound = True Then
+        ElseIf sec15_rb.Checked = True Then
             timer_lbl.Text = "15"
-        ElseIf sec20_rb.Checked = Sound = True Then
+        ElseIf sec20_rb.Checked = True Then
             timer_lbl.Text = "20"
-        ElseIf sec30_rb.Checked = Sound = True Then
+        ElseIf sec30_rb.Checked = True Then
             timer_lbl.Text = "30"
         End If
         Selecttimer_gb.Enabled = True
@@ -366,44 +358,43 @@ Public Class Exercice1_frm
     End Sub
 
     Private Sub TimeSet()
-        Dim Sound As Boolean = True
         ' time is the gap in milliseconds between numbers: the round length divided by the case
         ' count. For example, 3 cases over 10 s gives 10000 / 3 = 3333.33 ms, and 12 cases over 10
         ' s gives 833.33 ms. If no pairing matches, time keeps its previous value.
-        If case3_rb.Checked = Sound And sec10_rb.Checked = Sound Then
+        If case3_rb.Checked = True And sec10_rb.Checked = True Then
             time = 3333.3333333333335
-        ElseIf case3_rb.Checked = Sound And sec15_rb.Checked = Sound Then
+        ElseIf case3_rb.Checked = True And sec15_rb.Checked = True Then
             time = 5000
-        ElseIf case3_rb.Checked = Sound And sec20_rb.Checked = Sound Then
+        ElseIf case3_rb.Checked = True And sec20_rb.Checked = True Then
             time = 6666.666666666667
-        ElseIf case3_rb.Checked = Sound And sec30_rb.Checked = Sound Then
+        ElseIf case3_rb.Checked = True And sec30_rb.Checked = True Then
             time = 10000
 
-        ElseIf case6_rb.Checked = Sound And sec10_rb.Checked = Sound Then
+        ElseIf case6_rb.Checked = True And sec10_rb.Checked = True Then
             time = 1666.6666666666667
-        ElseIf case6_rb.Checked = Sound And sec15_rb.Checked = Sound Then
+        ElseIf case6_rb.Checked = True And sec15_rb.Checked = True Then
             time = 2500
-        ElseIf case6_rb.Checked = Sound And sec20_rb.Checked = Sound Then
+        ElseIf case6_rb.Checked = True And sec20_rb.Checked = True Then
             time = 3333.3333333333335
-        ElseIf case6_rb.Checked = Sound And sec30_rb.Checked = Sound Then
+        ElseIf case6_rb.Checked = True And sec30_rb.Checked = True Then
             time = 5000
 
-        ElseIf case9_rb.Checked = Sound And sec10_rb.Checked = Sound Then
+        ElseIf case9_rb.Checked = True And sec10_rb.Checked = True Then
             time = 1111.111111111111
-        ElseIf case9_rb.Checked = Sound And sec15_rb.Checked = Sound Then
+        ElseIf case9_rb.Checked = True And sec15_rb.Checked = True Then
             time = 1666.6666666666667
-        ElseIf case9_rb.Checked = Sound And sec20_rb.Checked = Sound Then
+        ElseIf case9_rb.Checked = True And sec20_rb.Checked = True Then
             time = 2222.222222222222
-        ElseIf case9_rb.Checked = Sound And sec30_rb.Checked = Sound Then
+        ElseIf case9_rb.Checked = True And sec30_rb.Checked = True Then
             time = 3333.3333333333335
 
-        ElseIf case12_rb.Checked = Sound And sec10_rb.Checked = Sound Then
+        ElseIf case12_rb.Checked = True And sec10_rb.Checked = True Then
             time = 833.3333333333334
-        ElseIf case12_rb.Checked = Sound And sec15_rb.Checked = Sound Then
+        ElseIf case12_rb.Checked = True And sec15_rb.Checked = True Then
             time = 1250
-        ElseIf case12_rb.Checked = Sound And sec20_rb.Checked = Sound Then
+        ElseIf case12_rb.Checked = True And sec20_rb.Checked = True Then
             time = 1666.6666666666667
-        ElseIf case12_rb.Checked = Sound And sec30_rb.Checked = Sound Then
+        ElseIf case12_rb.Checked = True And sec30_rb.Checked = True Then
             time = 2500
         End If
     End Sub
@@ -427,8 +418,7 @@ Public Class Exercice1_frm
     ''' Enables the first 3, 6, 9 or 12 boxes to match the checked case count and disables the rest.
     ''' </summary>
     Private Sub Nenable()
-        Dim Sound As Boolean = True
-        If case12_rb.Checked = Sound Then
+        If case12_rb.Checked = True Then
             N1_tb.Enabled = True
             N2_tb.Enabled = True
             N3_tb.Enabled = True
@@ -441,7 +431,7 @@ Public Class Exercice1_frm
             N10_tb.Enabled = True
             N11_tb.Enabled = True
             N12_tb.Enabled = True
-        ElseIf case9_rb.Checked = Sound Then
+        ElseIf case9_rb.Checked = True Then
             N1_tb.Enabled = True
             N2_tb.Enabled = True
             N3_tb.Enabled = True
@@ -454,7 +444,7 @@ Public Class Exercice1_frm
             N10_tb.Enabled = False
             N11_tb.Enabled = False
             N12_tb.Enabled = False
-        ElseIf case6_rb.Checked = Sound Then
+        ElseIf case6_rb.Checked = True Then
             N1_tb.Enabled = True
             N2_tb.Enabled = True
             N3_tb.Enabled = True
@@ -467,7 +457,7 @@ Public Class Exercice1_frm
             N10_tb.Enabled = False
             N11_tb.Enabled = False
             N12_tb.Enabled = False
-        ElseIf case3_rb.Checked = Sound Then
+        ElseIf case3_rb.Checked = True Then
             N1_tb.Enabled = True
             N2_tb.Enabled = True
             N3_tb.Enabled = True
