@@ -33,7 +33,7 @@ Public Class Exercice1_frm
     Private time As Double
     Private NumberN As Integer
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_btn.Click
+    Private Sub Cancel_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_btn.Click
         Me.Close()
     End Sub
 

@@ -37,7 +37,7 @@ Public Class Exercice3_frm
     End Sub
 
 #Region "ButtonsControl"
-    Private Sub Button1_Click(ByVal sender As System.Object, _
+    Private Sub Cancel_btn_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles Cancel_btn.Click
         Me.Close()
     End Sub
