@@ -21,12 +21,12 @@ Partial Class Exercice1_frm
     Friend WithEvents Timer As System.Timers.Timer
     Friend WithEvents N2_tb As System.Windows.Forms.TextBox
     Friend WithEvents N3_tb As System.Windows.Forms.TextBox
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Hard_rb As System.Windows.Forms.RadioButton
     Friend WithEvents N4_tb As System.Windows.Forms.TextBox
     Friend WithEvents N5_tb As System.Windows.Forms.TextBox
     Friend WithEvents N6_tb As System.Windows.Forms.TextBox
     Friend WithEvents N7_tb As System.Windows.Forms.TextBox
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Normal_rb As System.Windows.Forms.RadioButton
     Friend WithEvents N8_tb As System.Windows.Forms.TextBox
     Friend WithEvents N9_tb As System.Windows.Forms.TextBox
     Friend WithEvents N10_tb As System.Windows.Forms.TextBox
@@ -122,8 +122,8 @@ Partial Class Exercice1_frm
         Me.Validate_btn = New System.Windows.Forms.Button()
         Me.Timer2 = New System.Timers.Timer()
         Me.SelectPreset_gb = New System.Windows.Forms.GroupBox()
-        Me.RadioButton3 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.Hard_rb = New System.Windows.Forms.RadioButton()
+        Me.Normal_rb = New System.Windows.Forms.RadioButton()
         Me.PieceOfCake_rb = New System.Windows.Forms.RadioButton()
         Me.Reset_btn = New System.Windows.Forms.Button()
         Me.Counter_lbl = New System.Windows.Forms.Label()
@@ -586,7 +586,7 @@ Partial Class Exercice1_frm
         '
         'SelectPreset_gb
         '
-        Me.SelectPreset_gb.Controls.AddRange(New System.Windows.Forms.Control() {Me.RadioButton3, Me.RadioButton2, Me.PieceOfCake_rb})
+        Me.SelectPreset_gb.Controls.AddRange(New System.Windows.Forms.Control() {Me.Hard_rb, Me.Normal_rb, Me.PieceOfCake_rb})
         Me.SelectPreset_gb.Location = New System.Drawing.Point(40, 304)
         Me.SelectPreset_gb.Name = "SelectPreset_gb"
         Me.SelectPreset_gb.Size = New System.Drawing.Size(296, 40)
@@ -594,23 +594,23 @@ Partial Class Exercice1_frm
         Me.SelectPreset_gb.TabStop = False
         Me.SelectPreset_gb.Text = "Select Preset"
         '
-        'RadioButton3
+        'Hard_rb
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(216, 16)
-        Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.Size = New System.Drawing.Size(56, 16)
-        Me.RadioButton3.TabIndex = 2
-        Me.RadioButton3.Text = "Hard"
+        Me.Hard_rb.Location = New System.Drawing.Point(216, 16)
+        Me.Hard_rb.Name = "Hard_rb"
+        Me.Hard_rb.Size = New System.Drawing.Size(56, 16)
+        Me.Hard_rb.TabIndex = 2
+        Me.Hard_rb.Text = "Hard"
         '
-        'RadioButton2
+        'Normal_rb
         '
-        Me.RadioButton2.Checked = True
-        Me.RadioButton2.Location = New System.Drawing.Point(132, 16)
-        Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(64, 16)
-        Me.RadioButton2.TabIndex = 1
-        Me.RadioButton2.TabStop = True
-        Me.RadioButton2.Text = "Normal"
+        Me.Normal_rb.Checked = True
+        Me.Normal_rb.Location = New System.Drawing.Point(132, 16)
+        Me.Normal_rb.Name = "Normal_rb"
+        Me.Normal_rb.Size = New System.Drawing.Size(64, 16)
+        Me.Normal_rb.TabIndex = 1
+        Me.Normal_rb.TabStop = True
+        Me.Normal_rb.Text = "Normal"
         '
         'PieceOfCake_rb
         '

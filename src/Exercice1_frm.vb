@@ -301,13 +301,13 @@ Public Class Exercice1_frm
     ''' Hard preset: 4 digits, 9 cases, 15 s. Like the other preset handlers it does not test
     ''' Checked, so it also runs when this button is unchecked.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+    Private Sub Hard_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hard_rb.CheckedChanged
         digits4_rb.Checked = True
         case9_rb.Checked = True
         sec15_rb.Checked = True
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub Normal_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Normal_rb.CheckedChanged
         digits3_rb.Checked = True
         case6_rb.Checked = True
         sec15_rb.Checked = True

@@ -232,13 +232,13 @@ Public Class Exercice2_frm
     ''' <summary>
     ''' Hard preset: 4 letters, 9 cases, 15 s.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+    Private Sub Hard_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hard_rb.CheckedChanged
         letters4_rb.Checked = True
         case9_rb.Checked = True
         sec15_rb.Checked = True
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub Normal_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Normal_rb.CheckedChanged
         letters3_rb.Checked = True
         case6_rb.Checked = True
         sec15_rb.Checked = True

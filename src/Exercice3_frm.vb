@@ -361,13 +361,13 @@ Public Class Exercice3_frm
     ''' Checking these radio buttons raises their own handlers, which update the countdown label and
     ''' the boxes. Hard means 4 colors, 9 cases and 15 seconds.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+    Private Sub Hard_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hard_rb.CheckedChanged
         Colors4_rb.Checked = True
         case9_rb.Checked = True
         sec15_rb.Checked = True
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub Normal_rb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Normal_rb.CheckedChanged
         Colors3_rb.Checked = True
         case6_rb.Checked = True
         sec15_rb.Checked = True

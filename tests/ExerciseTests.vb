@@ -72,7 +72,7 @@ Public Class ExerciseTests
     Public Sub PresetsSetItemsCasesAndTimer(ByVal Name As String, ByVal Items As String)
         Open(Name)
         Dim Preset As Object
-        For Each Preset In {({"RadioButton3", 4, 9, 15}), ({"PieceOfCake_rb", 3, 3, 20}), ({"RadioButton2", 3, 6, 15})}
+        For Each Preset In {({"Hard_rb", 4, 9, 15}), ({"PieceOfCake_rb", 3, 3, 20}), ({"Normal_rb", 3, 6, 15})}
             Find(Preset(0)).Checked = True
             Assert.True(Find(Items & Preset(1) & "_rb").Checked)
             Assert.True(Find("case" & Preset(2) & "_rb").Checked)
