@@ -629,7 +629,7 @@ Public Class Exercice3_frm
 
 #End Region
 
-#Region "Function for choosing the best Color depending on the position in the array"
+#Region "Color numbers"
     ''' <summary>
     ''' This maps names back to GetColor's numbering, and each number must equal the combobox index
     ''' + 1 in the item order Red, Blue, Yellow, White, Green. For example, White gives 4, which

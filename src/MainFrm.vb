@@ -25,7 +25,7 @@ Public Class MainFrm
 
 
 
-#Region "EXERCICE 3"
+#Region "Menu & buttons"
 
     ''' <summary>
     ''' End stops the whole process at once, so open windows close without their Closing or
