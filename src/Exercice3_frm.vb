@@ -209,18 +209,18 @@ Public Class Exercice3_frm
     ''' </summary>
     Private Sub Random()
 
-        Dim Random As New Random
+        Dim newrandom As New System.Random()
         If Colors2_rb.Checked = True Then
-            C = GetColor(Random.Next(1, 3))
+            C = GetColor(newrandom.Next(1, 3))
 
         ElseIf Colors3_rb.Checked = True Then
-            C = GetColor(Random.Next(1, 4))
+            C = GetColor(newrandom.Next(1, 4))
 
         ElseIf Colors4_rb.Checked = True Then
-            C = GetColor(Random.Next(1, 5))
+            C = GetColor(newrandom.Next(1, 5))
 
         ElseIf Colors5_rb.Checked = True Then
-            C = GetColor(Random.Next(1, 6))
+            C = GetColor(newrandom.Next(1, 6))
 
         End If
         Select Case C
